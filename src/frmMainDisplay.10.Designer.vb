@@ -1,0 +1,4 @@
+Partial Class frmMainDisplay
+    Inherits System.Windows.Forms.Form
+
+End Class
