@@ -583,5 +583,42 @@ Partial Public Class frmMainDisplay
 
     End Sub
 
+    ''' <summary>
+    ''' Cancel on the edit page: back to the Parameters page with nothing written.
+    ''' </summary>
+    Private Sub butExitEditParams_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butExitEditParams.Click
+        Call SelectMyTabPage(tcMain, "tpParameters", tbTabHide)
+    End Sub
+
+    ''' <summary>
+    ''' Exit on the help page: back to the edit page.
+    ''' </summary>
+    Private Sub butCloseParameterHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butCloseParameterHelp.Click
+        Call SelectMyTabPage(tcMain, "tpEditParameters", tbTabHide)
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the edit boxes to what ValidateProbeParameter accepts: digits for FA, RA, AD and FB,
+    ''' printable characters for the labels, letters and digits for the key. Backspace always passes.
+    ''' </summary>
+    Private Sub FilterEditParameterKeys(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbFARAAD.KeyPress, tbSFB.KeyPress, tbCLLBUL.KeyPress, tbPasswordKY.KeyPress
+        Dim Allowed As Boolean
+        Try
+            If AscW(e.KeyChar) = 8 Then Exit Sub
+            Select Case DirectCast(sender, TextBox).Name
+                Case "tbFARAAD", "tbSFB"
+                    Allowed = Char.IsDigit(e.KeyChar)
+                Case "tbCLLBUL"
+                    Allowed = Not Char.IsControl(e.KeyChar)
+                Case "tbPasswordKY"
+                    Allowed = Char.IsLetterOrDigit(e.KeyChar)
+            End Select
+            If Not Allowed Then e.KeyChar = ChrW(0)
+        Catch ex As Exception
+            MessageBox.Show("The following error occurred in..." & vbCrLf & _
+                            "frmMainDisplay.vb, Procedure: FilterEditParameterKeys" & vbCrLf & _
+                            "Err message: " & ex.Message.ToString, ex.GetType.ToString)
+        End Try
+    End Sub
 
 End Class

@@ -97,6 +97,45 @@ Partial Public Class frmMainDisplay
     End Function
 #End Region
 
+#Region " Data log file ON OFF "
+
+    ''' <summary>
+    ''' ON asks for the log's .txt with a save dialog and opens it; the first tick then writes the
+    ''' header. OFF closes the log and writes its hash file. Cancelling the dialog leaves logging off.
+    ''' </summary>
+    Private Sub swEnableLogFileProbe1_StateChanged(ByVal sender As Object, ByVal e As NationalInstruments.UI.ActionEventArgs) Handles swEnableLogFileProbe1.StateChanged
+        Try
+            If swEnableLogFileProbe1.Value = True Then
+                Using sfd_file As New SaveFileDialog
+                    sfd_file.Title = "Select the data log text file (.txt) to write"
+                    sfd_file.Filter = "txt files (*.txt)|*.txt|All files (*.*)|*.*"
+                    sfd_file.FilterIndex = 1
+                    sfd_file.DefaultExt = "txt"
+                    sfd_file.RestoreDirectory = True
+                    If sfd_file.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+                        swEnableLogFileProbe1.Value = False
+                        Exit Sub
+                    End If
+                    CloseProbeLogFile()
+                    gWriteProbeLogFile = New StreamWriter(sfd_file.FileName, False)
+                    glcnt1 = 0
+                    tbLogFile1.Text = sfd_file.FileName
+                End Using
+                lbLogFileOnOffLD.Text = "Log File: ON"
+                lbLogFileOnOffTS.Text = "Log File: ON"
+            Else
+                CloseProbeLogFile()
+                lbLogFileOnOffLD.Text = "Log File: OFF"
+                lbLogFileOnOffTS.Text = "Log File: OFF"
+            End If
+        Catch ex As Exception
+            MessageBox.Show("The following error occurred in..." & vbCrLf & _
+            "frmMainDisplay, Procedure: swEnableLogFileProbe1_StateChanged" & vbCrLf & _
+            "Err message: " & ex.Message.ToString, ex.GetType.ToString)
+        End Try
+    End Sub
+#End Region
+
 #Region " SET COLORS FOR STD AND UUT PROBE DATA ITEMS "
 
     Private Sub SelectColorForSTDItemsDisplayedToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectColorForSTDItemsDisplayedToolStripMenuItem.Click

@@ -174,7 +174,7 @@ Partial Public Class frmMainDisplay
         End Try
     End Sub
 
-    Private Sub butClearAlarmList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub butClearAlarmList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butClearAlarmList.Click
         ResetAlarmListAndCounter()
     End Sub
 

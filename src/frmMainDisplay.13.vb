@@ -434,7 +434,7 @@ Partial Public Class frmMainDisplay
     ''' <summary>
     ''' Moves the caret to the end of the alarm list so the view follows the newest text.
     ''' </summary>
-    Private Sub tbAlarmList_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs)
+    Private Sub tbAlarmList_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles tbAlarmList.MouseDown
         'Sets the cursor to the end of text when a mouse RE/click occurs over the rtb control
         'Prevents the control from auto-scrolling to rtb UPON NEW text being added to the field.
         'For the displaying of some text fields that are set as read-only. (as opposed to disabled)

@@ -441,6 +441,103 @@ Partial Public Class frmMainDisplay
                            & "Err message: " & exc.Message.ToString, exc.GetType.ToString)
         End Try
     End Sub 'End sub ExitToolStripMenuItem_Click()
+    '
+    ''' <summary>
+    ''' Marks the chosen menu item as the page shown: Cyan for it, SlateGray for the others.
+    ''' </summary>
+    Private Sub MarkSelectedMenuItem(ByVal MySelected As ToolStripMenuItem)
+        For Each MyItem As ToolStripMenuItem In New ToolStripMenuItem() {Me.FindProbesToolStripMenuItem, Me.LiveDataToolStripMenuItem, _
+                Me.TrendsStatisticsToolStripMenuItem, Me.SettingsToolStripMenuItem, Me.LogFileToolStripMenuItem, Me.AlarmsToolStripMenuItem}
+            MyItem.BackColor = If(MyItem Is MySelected, Color.Cyan, Color.SlateGray)
+        Next
+    End Sub
+    '
+    Private Sub FindProbesToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindProbesToolStripMenuItem.Click
+        Try
+            Call StartIRTDAutoSearch()
+        Catch exc As Exception
+            MessageBox.Show("The following error occurred in..." & vbCrLf _
+                           & "frmMainDisplay.vb, " & "Procedure: FindProbesToolStripMenuItem_Click" & vbCrLf _
+                           & "Err message: " & exc.Message.ToString, exc.GetType.ToString)
+        End Try
+    End Sub
+    '
+    Private Sub ShowMenuPage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LiveDataToolStripMenuItem.Click, _
+            TrendsStatisticsToolStripMenuItem.Click, AlarmsToolStripMenuItem.Click, LogFileToolStripMenuItem.Click
+        Try
+            Select Case DirectCast(sender, ToolStripMenuItem).Name
+                Case "LiveDataToolStripMenuItem"
+                    Call SelectMyTabPage(Me.tcMain, "tpLiveData", Me.tbTabHide)
+                Case "TrendsStatisticsToolStripMenuItem"
+                    Call SelectMyTabPage(Me.tcMain, "tpTrendsStats", Me.tbTabHide)
+                Case "AlarmsToolStripMenuItem"
+                    Call SelectMyTabPage(Me.tcMain, "tpAlarms", Me.tbTabHide)
+                Case "LogFileToolStripMenuItem"
+                    Call SelectMyTabPage(Me.tcMain, "tpLogFile", Me.tbTabHide)
+            End Select
+            Call MarkSelectedMenuItem(DirectCast(sender, ToolStripMenuItem))
+        Catch exc As Exception
+            MessageBox.Show("The following error occurred in..." & vbCrLf _
+                           & "frmMainDisplay.vb, " & "Procedure: ShowMenuPage" & vbCrLf _
+                           & "Err message: " & exc.Message.ToString, exc.GetType.ToString)
+        End Try
+    End Sub
+    '
+    ''' <summary>
+    ''' The limit-alarm LEDs on the Live Data and Trends pages open the Alarms page.
+    ''' </summary>
+    Private Sub ledLimitAlarm_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ledLimitAlarmLD.Click, ledLimitAlarmTS.Click
+        Call ShowMenuPage(Me.AlarmsToolStripMenuItem, e)
+    End Sub
+    '
+    ''' <summary>
+    ''' Settings, Standard IRTD or UUT IRTD: stops the timer's reading and reads every parameter of that
+    ''' probe on the Parameters page. Refresh reads gUseProbeAddress again.
+    ''' </summary>
+    Private Sub ReadProbeParametersMenu(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StandardIRTDToolStripMenuItem.Click, UUTIRTDToolStripMenuItem.Click
+        Try
+            TimerProbes.Enabled = False
+            If sender Is Me.StandardIRTDToolStripMenuItem Then
+                gUseProbeAddress = gProbe1StdAddr
+            Else
+                gUseProbeAddress = gProbe2UUTAddr
+            End If
+            Call SelectMyTabPage(Me.tcMain, "tpParameters", Me.tbTabHide)
+            Call MarkSelectedMenuItem(Me.SettingsToolStripMenuItem)
+            Call AutoDetectIRTDProbeAndReadDisplayParameters(gUseProbeAddress)
+        Catch exc As Exception
+            MessageBox.Show("The following error occurred in..." & vbCrLf _
+                           & "frmMainDisplay.vb, " & "Procedure: ReadProbeParametersMenu" & vbCrLf _
+                           & "Err message: " & exc.Message.ToString, exc.GetType.ToString)
+        End Try
+    End Sub
+    '
+    Private Sub DataLogFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DataLogFileToolStripMenuItem.Click
+        Try
+            Call ValidateDataLogFileIntegrity()
+        Catch exc As Exception
+            MessageBox.Show("The following error occurred in..." & vbCrLf _
+                           & "frmMainDisplay.vb, " & "Procedure: DataLogFileToolStripMenuItem_Click" & vbCrLf _
+                           & "Err message: " & exc.Message.ToString, exc.GetType.ToString)
+        End Try
+    End Sub
+    '
+    ''' <summary>
+    ''' The read-only display boxes hide the text caret whenever one takes focus.
+    ''' </summary>
+    Private Sub DisableCursor(ByVal sender As Object, ByVal e As System.EventArgs) Handles lbDeltaLiveDataPage1.GotFocus, tbAddr1.GotFocus, tbAddr2.GotFocus, _
+            tbCalDateProbe1.GotFocus, tbCalDateProbe2.GotFocus, tbParamDesc.GotFocus, tbPrb1Units.GotFocus, tbPrb2Units.GotFocus, tbSNProbe1.GotFocus, _
+            tbSNProbe2.GotFocus, tbSTDBusyScreen.GotFocus, tbSTDHeader.GotFocus, tbSTDInvalidRdg.GotFocus, tbScaleProbe1.GotFocus, tbScaleProbe2.GotFocus, _
+            tbTabHide.GotFocus, tbTempProbe1.GotFocus, tbTempProbe2.GotFocus, tbUUTBusyScreen.GotFocus, tbUUTHeader.GotFocus, tbUUTInvalidRdg.GotFocus, _
+            tbUserLabelProbe1.GotFocus, tbUserLabelProbe2.GotFocus
+        Try
+            Call HideCaret(CType(sender, TextBox).Handle)
+        Catch exc As Exception
+            MessageBox.Show("The following error occurred in..." & vbCrLf _
+                           & "frmMainDisplay.vb, " & "Procedure: DisableCursor" & vbCrLf _
+                           & "Err message: " & exc.Message.ToString, exc.GetType.ToString)
+        End Try
+    End Sub
 #End Region
 #Region " Shared GetUserLabelProbe1, GetUserLabelProbe2, GetCalDateProbe1, GetCalDateProbe2, GetScaleProbe1, GetScaleProbe2  "
     ''' <summary>

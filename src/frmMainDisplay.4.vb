@@ -504,6 +504,118 @@ SkipDisplayReset:
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The reset switch on the Live Data page does what swReset does on the Trends page.
+    ''' </summary>
+    Private Sub swResetLD_StateChanged(ByVal sender As System.Object, ByVal e As NationalInstruments.UI.ActionEventArgs) Handles swResetLD.StateChanged
+        Try
+            ResetTrendsAndStats("ResetAll")
+            ResetAllAlarmConditions()
+
+        Catch ex As Exception
+            MessageBox.Show("The following error occurred in..." & vbCrLf & _
+            "frmMainDisplay.vb, Procedure: swResetLD_StateChanged" & vbCrLf & "Err message: " & ex.Message.ToString(), ex.GetType().ToString())
+        End Try
+    End Sub
+
+    Private Sub butCopyChartToClipboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butCopyChartToClipboard.Click
+        Try
+            Using ChartImage As New Bitmap(ScatterGraphBoth.Width, ScatterGraphBoth.Height)
+                ScatterGraphBoth.DrawToBitmap(ChartImage, New Rectangle(0, 0, ChartImage.Width, ChartImage.Height))
+                Clipboard.SetImage(ChartImage)
+            End Using
+            tslStatus.Text = "Trend chart copied to the clipboard"
+
+        Catch ex As Exception
+            MessageBox.Show("The following error occurred in..." & vbCrLf & _
+            "frmMainDisplay.vb, Procedure: butCopyChartToClipboard_Click" & vbCrLf & "Err message: " & ex.Message.ToString(), ex.GetType().ToString())
+        End Try
+    End Sub
+
+#End Region
+
+#Region " DATA CURSOR ROUTINES "
+
+    ''' <summary>
+    ''' The data cursor shows while swCursorCtrl is on and one of the plot switches has put it on a plot.
+    ''' </summary>
+    Private Sub swCursorCtrl_StateChanged(ByVal sender As System.Object, ByVal e As NationalInstruments.UI.ActionEventArgs) Handles swCursorCtrl.StateChanged
+        Try
+            dataCursor.Visible = swCursorCtrl.Value And Not dataCursor.Plot Is Nothing
+
+        Catch ex As Exception
+            MessageBox.Show("The following error occurred in..." & vbCrLf & _
+            "frmMainDisplay.vb, Procedure: swCursorCtrl_StateChanged" & vbCrLf & "Err message: " & ex.Message.ToString(), ex.GetType().ToString())
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Puts the cursor on the plot of the clicked switch, one plot at a time, at its newest point.
+    ''' </summary>
+    Private Sub SelectCursorPlot(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles swSTDCursor.Click, swUUTCursor.Click, swDeltaCursor.Click
+        Dim swClicked As NationalInstruments.UI.WindowsForms.Switch = DirectCast(sender, NationalInstruments.UI.WindowsForms.Switch)
+        Try
+            Dim CursorOn As Boolean = swClicked.Value
+            swSTDCursor.Value = CursorOn And swClicked Is swSTDCursor
+            swUUTCursor.Value = CursorOn And swClicked Is swUUTCursor
+            swDeltaCursor.Value = CursorOn And swClicked Is swDeltaCursor
+
+            If swSTDCursor.Value Then
+                dataCursor.Plot = ScatterPlotBothSTD
+            ElseIf swUUTCursor.Value Then
+                dataCursor.Plot = ScatterPlotBothUUT
+            ElseIf swDeltaCursor.Value Then
+                dataCursor.Plot = ScatterPlotDelta
+            Else
+                dataCursor.Plot = Nothing
+            End If
+            TrackCurrentPlotPoint()
+            dataCursor.Visible = swCursorCtrl.Value And Not dataCursor.Plot Is Nothing
+
+        Catch ex As Exception
+            MessageBox.Show("The following error occurred in..." & vbCrLf & _
+            "frmMainDisplay.vb, Procedure: SelectCursorPlot" & vbCrLf & "Err message: " & ex.Message.ToString(), ex.GetType().ToString())
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' First, Previous, Next and Last move the cursor along the points of its plot.
+    ''' </summary>
+    Private Sub MoveDataCursor(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butMoveFirst.Click, butMoveBack.Click, butMoveNext.Click, butMoveLast.Click
+        Try
+            If dataCursor.Plot Is Nothing Then Exit Sub
+            Select Case DirectCast(sender, Button).Name
+                Case "butMoveFirst"
+                    dataCursor.PointIndex = 0
+                Case "butMoveBack"
+                    dataCursor.PointIndex = dataCursor.PointIndex - 1
+                Case "butMoveNext"
+                    dataCursor.PointIndex = dataCursor.PointIndex + 1
+                Case "butMoveLast"
+                    dataCursor.PointIndex = dataCursor.Plot.HistoryCount - 1
+            End Select
+
+        Catch ex As Exception
+            MessageBox.Show("The following error occurred in..." & vbCrLf & _
+            "frmMainDisplay.vb, Procedure: MoveDataCursor" & vbCrLf & "Err message: " & ex.Message.ToString(), ex.GetType().ToString())
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Keeps the data cursor on the newest point of the plot that it is on.
+    ''' </summary>
+    Public Sub TrackCurrentPlotPoint()
+        Try
+            If Not dataCursor.Plot Is Nothing Then
+                dataCursor.PointIndex = dataCursor.Plot.HistoryCount - 1
+            End If
+
+        Catch ex As Exception
+            MessageBox.Show("The following error occurred in..." & vbCrLf & _
+            "frmMainDisplay.vb, Procedure: TrackCurrentPlotPoint" & vbCrLf & "Err message: " & ex.Message.ToString(), ex.GetType().ToString())
+        End Try
+    End Sub
+
 #End Region
 
 End Class
