@@ -712,7 +712,7 @@ Partial Class frmMainDisplay
         Me.XAxis2.MinorDivisions.GridColor = System.Drawing.Color.White
         Me.XAxis2.MinorDivisions.GridVisible = True
         Me.XAxis2.MinorDivisions.TickVisible = True
-        Me.XAxis2.Mode = NationalInstruments.UI.AxisMode.Fixed
+        Me.XAxis2.Mode = NationalInstruments.UI.AxisMode.AutoScaleLoose
         Me.XAxis2.Range = New NationalInstruments.UI.Range(0.0R, 5.0R)
         '
         'YAxis2

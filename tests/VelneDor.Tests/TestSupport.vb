@@ -17,12 +17,12 @@ Public Module ProbeLine
         _started = True
         Dim probeEnd As String = "/tmp/irtd-test-probes"
         Dim root As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", ".."))
-        _processes.Add(Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & Port & " pty,raw,echo=0,link=" & probeEnd) With {.UseShellExecute = False}))
+        _processes.Add(Process.Start(New ProcessStartInfo("socat", "pty,raw,echo=0,link=" & Port & " pty,raw,echo=0,link=" & probeEnd) With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}))
         For i As Integer = 1 To 50
             If File.Exists(Port) AndAlso File.Exists(probeEnd) Then Exit For
             Threading.Thread.Sleep(100)
         Next
-        _processes.Add(Process.Start(New ProcessStartInfo("mono", Path.Combine(root, "stubs", "ProbeStandIn", "bin", "Debug", "net48", "ProbeStandIn.exe") & " " & probeEnd & " 01 02") With {.UseShellExecute = False, .RedirectStandardOutput = True}))
+        _processes.Add(Process.Start(New ProcessStartInfo("mono", Path.Combine(root, "stubs", "ProbeStandIn", "bin", "Debug", "net48", "ProbeStandIn.exe") & " " & probeEnd & " 01 02") With {.UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}))
         _processes.Last().StandardOutput.ReadLine()
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() _processes.ForEach(Sub(p) If Not p.HasExited Then p.Kill())
     End Sub
