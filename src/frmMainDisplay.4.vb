@@ -520,10 +520,10 @@ SkipDisplayReset:
 
     Private Sub butCopyChartToClipboard_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butCopyChartToClipboard.Click
         Try
-            Using ChartImage As New Bitmap(ScatterGraphBoth.Width, ScatterGraphBoth.Height)
-                ScatterGraphBoth.DrawToBitmap(ChartImage, New Rectangle(0, 0, ChartImage.Width, ChartImage.Height))
-                Clipboard.SetImage(ChartImage)
-            End Using
+            ' The clipboard keeps the image, so it is not disposed here.
+            Dim ChartImage As New Bitmap(ScatterGraphBoth.Width, ScatterGraphBoth.Height)
+            ScatterGraphBoth.DrawToBitmap(ChartImage, New Rectangle(0, 0, ChartImage.Width, ChartImage.Height))
+            Clipboard.SetImage(ChartImage)
             tslStatus.Text = "Trend chart copied to the clipboard"
 
         Catch ex As Exception

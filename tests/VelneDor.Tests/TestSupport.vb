@@ -81,3 +81,10 @@ Public Module FormCalls
         target.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).Invoke(target, New Object() {If(sender, target), If(e, EventArgs.Empty)})
     End Sub
 End Module
+
+Public Module SwitchState
+    ''' <summary>Puts a switch in a state without raising its events, as a restored form would.</summary>
+    Public Sub SetQuietly(ByVal sw As NationalInstruments.UI.WindowsForms.Switch, ByVal value As Boolean)
+        GetType(NationalInstruments.UI.WindowsForms.Switch).GetField("_value", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(sw, value)
+    End Sub
+End Module
