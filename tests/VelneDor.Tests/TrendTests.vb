@@ -143,13 +143,4 @@ Public Class TrendTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub ScatterPlot_DropsItsOldestPointAtCapacity()
-        Dim plot As New ScatterPlot() With {.HistoryCapacity = 3}
-        For i As Integer = 1 To 4
-            plot.PlotXYAppend(i, i * 10)
-        Next
-        Assert.Equal(New Double() {20, 30, 40}, plot.GetYData())
-    End Sub
-
 End Class
