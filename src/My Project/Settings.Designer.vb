@@ -26,6 +26,14 @@ Namespace My
 #End If
 #End Region
 
+        ' Mono's settings provider writes a setting that still holds its default as an empty value,
+        ' which reads back as Color.Empty (black text on the black display). Assigning the colours
+        ' before a save makes it write their names.
+        Private Sub WriteColorsOnSave(sender As Object, e As Global.System.ComponentModel.CancelEventArgs) Handles Me.SettingsSaving
+            Me.STDColor = Me.STDColor
+            Me.UUTColor = Me.UUTColor
+        End Sub
+
         Public Shared ReadOnly Property [Default]() As MySettings
             Get
 

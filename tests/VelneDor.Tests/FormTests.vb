@@ -28,6 +28,17 @@ Public Class FormTests
     End Sub
 
     <Fact>
+    Public Sub SavedSettings_KeepTheColoursForTheNextStart()
+        Dim settings As New Global.VelneDor.My.MySettings()
+        Dim shown As Color = settings.STDColor
+        settings.Save()
+        Dim nextStart As New Global.VelneDor.My.MySettings()
+        Assert.False(nextStart.STDColor.IsEmpty)
+        Assert.Equal(shown.Name, nextStart.STDColor.Name)
+        Assert.Equal(settings.UUTColor.Name, nextStart.UUTColor.Name)
+    End Sub
+
+    <Fact>
     Public Sub DisplayBoxes_TakeFocusWithoutAnErrorBox()
         Using frm As New frmMainDisplay()
             Using answers As New DialogAnswerer()
