@@ -404,10 +404,15 @@ Namespace NationalInstruments.UI.WindowsForms
             g.DrawRectangle(Pens.Black, x - 4, t.Y - 4, 8, t.Height + 8)
             If MajorDivisions.Interval <= 0 Then Return
             Using p As New Pen(ForeColor), b As New SolidBrush(ForeColor)
-                Dim count As Integer = CInt(Math.Min(50, Math.Floor((Range.Maximum - Range.Minimum) / MajorDivisions.Interval)))
-                Dim labelEvery As Integer = Math.Max(1, count \ 10)
+                ' At most 50 ticks: the step grows by whole intervals, and labels are thinned out so
+                ' that neighbouring ones do not overlap.
+                Dim span As Double = Math.Max(1.0E-9, Range.Maximum - Range.Minimum)
+                Dim stepSize As Double = MajorDivisions.Interval * Math.Ceiling(span / MajorDivisions.Interval / 50)
+                Dim count As Integer = CInt(Math.Floor(span / stepSize))
+                Dim widest As Single = g.MeasureString(MajorDivisions.LabelFormat.FormatDouble(Range.Maximum), Font).Width + 4
+                Dim labelEvery As Integer = Math.Max(1, CInt(Math.Ceiling(widest / Math.Max(1.0, t.Width * stepSize / span))))
                 For i As Integer = 0 To count
-                    Dim v As Double = Range.Minimum + i * MajorDivisions.Interval
+                    Dim v As Double = Range.Minimum + i * stepSize
                     Dim tx As Integer = t.X + CInt(Fraction(v) * t.Width)
                     g.DrawLine(p, tx, t.Bottom + 4, tx, t.Bottom + 9)
                     If i Mod labelEvery = 0 Then
