@@ -385,6 +385,17 @@ Namespace NationalInstruments.UI.WindowsForms
             Return New Rectangle(area.X + 10, area.Y + top + 4, Math.Max(1, area.Width - 20), 10)
         End Function
 
+        Private Function NiceStep(ByVal atLeast As Double) As Double
+            Dim result As Double = MajorDivisions.Interval
+            Dim factors() As Double = {2, 2.5, 2}
+            Dim i As Integer = 0
+            While result < atLeast
+                result *= factors(i Mod 3)
+                i += 1
+            End While
+            Return result
+        End Function
+
         Protected Overrides Function ValueAtPoint(ByVal p As Point) As Double
             Dim t As Rectangle = Track()
             Return ValueAt((p.X - t.X) / CDbl(t.Width))
@@ -404,13 +415,20 @@ Namespace NationalInstruments.UI.WindowsForms
             g.DrawRectangle(Pens.Black, x - 4, t.Y - 4, 8, t.Height + 8)
             If MajorDivisions.Interval <= 0 Then Return
             Using p As New Pen(ForeColor), b As New SolidBrush(ForeColor)
-                ' At most 50 ticks: the step grows by whole intervals, and labels are thinned out so
-                ' that neighbouring ones do not overlap.
+                ' Labels far enough apart not to overlap, every whole interval times 1, 2 or 5 times a
+                ' power of ten, and at most 50 ticks between them.
                 Dim span As Double = Math.Max(1.0E-9, Range.Maximum - Range.Minimum)
-                Dim stepSize As Double = MajorDivisions.Interval * Math.Ceiling(span / MajorDivisions.Interval / 50)
-                Dim count As Integer = CInt(Math.Floor(span / stepSize))
                 Dim widest As Single = g.MeasureString(MajorDivisions.LabelFormat.FormatDouble(Range.Maximum), Font).Width + 4
-                Dim labelEvery As Integer = Math.Max(1, CInt(Math.Ceiling(widest / Math.Max(1.0, t.Width * stepSize / span))))
+                Dim labelStep As Double = NiceStep(span * widest / t.Width)
+                Dim stepSize As Double = labelStep
+                For Each divisor As Integer In {5, 2}
+                    If labelStep / divisor >= Math.Max(span / 50, MajorDivisions.Interval) Then
+                        stepSize = labelStep / divisor
+                        Exit For
+                    End If
+                Next
+                Dim labelEvery As Integer = CInt(Math.Round(labelStep / stepSize))
+                Dim count As Integer = CInt(Math.Floor(span / stepSize + 1.0E-9))
                 For i As Integer = 0 To count
                     Dim v As Double = Range.Minimum + i * stepSize
                     Dim tx As Integer = t.X + CInt(Fraction(v) * t.Width)
