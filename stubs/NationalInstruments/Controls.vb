@@ -415,8 +415,8 @@ Namespace NationalInstruments.UI.WindowsForms
             g.DrawRectangle(Pens.Black, x - 4, t.Y - 4, 8, t.Height + 8)
             If MajorDivisions.Interval <= 0 Then Return
             Using p As New Pen(ForeColor), b As New SolidBrush(ForeColor)
-                ' Labels far enough apart not to overlap, every whole interval times 1, 2 or 5 times a
-                ' power of ten, and at most 50 ticks between them.
+                ' Ticks and labels sit on multiples of a step: the interval times 1, 2 or 5 times a power
+                ' of ten, labels far enough apart not to overlap, and at most 50 ticks.
                 Dim span As Double = Math.Max(1.0E-9, Range.Maximum - Range.Minimum)
                 Dim widest As Single = g.MeasureString(MajorDivisions.LabelFormat.FormatDouble(Range.Maximum), Font).Width + 4
                 Dim labelStep As Double = NiceStep(span * widest / t.Width)
@@ -427,10 +427,11 @@ Namespace NationalInstruments.UI.WindowsForms
                         Exit For
                     End If
                 Next
-                Dim labelEvery As Integer = CInt(Math.Round(labelStep / stepSize))
-                Dim count As Integer = CInt(Math.Floor(span / stepSize + 1.0E-9))
-                For i As Integer = 0 To count
-                    Dim v As Double = Range.Minimum + i * stepSize
+                Dim first As Long = CLng(Math.Ceiling(Range.Minimum / stepSize - 1.0E-9))
+                Dim last As Long = CLng(Math.Floor(Range.Maximum / stepSize + 1.0E-9))
+                Dim labelEvery As Long = CLng(Math.Round(labelStep / stepSize))
+                For i As Long = first To last
+                    Dim v As Double = i * stepSize
                     Dim tx As Integer = t.X + CInt(Fraction(v) * t.Width)
                     g.DrawLine(p, tx, t.Bottom + 4, tx, t.Bottom + 9)
                     If i Mod labelEvery = 0 Then
