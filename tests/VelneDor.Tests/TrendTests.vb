@@ -31,6 +31,32 @@ Public Class TrendTests
     End Sub
 
     <Fact>
+    Public Sub Tick_ResetsTrendsAndStatistics_WhenThePlotsReachTheirCapacity()
+        ProbeLine.OpenSession()
+        Using frm As New frmMainDisplay()
+            frm.InitializeDisplay()
+            gProbe1StdAddr = "01" : gProbe2UUTAddr = "02"
+            gProbe1STDFW4 = "T" : gProbe2UUTFW4 = "T"
+            gEnableStdDisplay = True : gEnableUUTDisplay = True
+            frm.EnableStdProbeDisplay()
+            frm.EnableUUTProbeDisplay()
+            frm.tbPointsBoth.Text = "2"
+            frm.ScatterPlotBothSTD.HistoryCapacity = 2
+            frm.ScatterPlotBothUUT.HistoryCapacity = 2
+            frm.ScatterPlotDelta.HistoryCapacity = 2
+            FormCalls.RunHandler(frm, "TimerProbes_Tick")
+            Assert.Equal(1, frm.ScatterPlotBothUUT.HistoryCount)
+            Assert.NotEqual("MAX: N/A", frm.lbMax1Both.Text)
+            FormCalls.RunHandler(frm, "TimerProbes_Tick")
+            Assert.Equal(0, frm.ScatterPlotBothSTD.HistoryCount)
+            Assert.Equal(0, frm.ScatterPlotBothUUT.HistoryCount)
+            Assert.Equal(0, frm.ScatterPlotDelta.HistoryCount)
+            Assert.Equal("MAX: N/A", frm.lbMax1Both.Text)
+        End Using
+        Close_TempProbe_SerialPort()
+    End Sub
+
+    <Fact>
     Public Sub SampleRate_RefusesValuesOutsideTheList()
         Using frm As New frmMainDisplay()
             frm.InitializeDisplay()
