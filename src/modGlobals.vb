@@ -121,7 +121,8 @@ Module modGlobals
     End Function
 
     ''' <summary>
-    ''' The md5, sha1 or sha256 of a file (or of file_bytes when given) as lower-case hex text.
+    ''' The md5, sha1 or sha256 of a file (or of file_bytes when given) as lower-case hex text, or
+    ''' "" for a file that does not exist.
     ''' </summary>
     Public Function hash_generator(ByVal hash_type As String, ByVal file_name As String, ByVal file_bytes As Byte()) As String
         Dim hasher As HashAlgorithm
@@ -136,7 +137,11 @@ Module modGlobals
                 Throw New ArgumentException("Unknown hash type: " & hash_type)
         End Select
         Using hasher
-            If file_bytes Is Nothing Then file_bytes = File.ReadAllBytes(file_name)
+            If file_bytes Is Nothing Then
+                ' A missing file has no digest, so a validation against it fails.
+                If Not File.Exists(file_name) Then Return ""
+                file_bytes = File.ReadAllBytes(file_name)
+            End If
             Return BitConverter.ToString(hasher.ComputeHash(file_bytes)).Replace("-", "").ToLowerInvariant()
         End Using
     End Function

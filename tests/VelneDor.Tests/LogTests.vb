@@ -45,6 +45,7 @@ Public Class LogTests
         Assert.Equal("a9993e364706816aba3e25717850c26c9cd0d89d", hash_generator("sha1", f, Nothing))
         Assert.Equal("ba7816bf8f01cfea414140de5dae2223b00361a396177a9cb410ff61f20015ad", hash_generator("sha256", f, Nothing))
         File.Delete(f)
+        Assert.Equal("", hash_generator("sha256", f, Nothing))
     End Sub
 
     <Fact>
