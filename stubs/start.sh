@@ -3,7 +3,8 @@
 #  1. makes a socat pseudo-terminal pair; the program's end is named like a serial port with COM
 #     in it (/dev/ttyUSB_COM1), so that Mono lists it and the last-port prompt recognises it;
 #  2. starts the probe stand-in with two probes (addresses 01 and 02) on the other end;
-#  3. runs VelneDor, and stops what it started when the program ends.
+#  3. runs VelneDor (with stubs/fonts.conf for the Windows fonts that the forms name), and stops
+#     what it started when the program ends.
 # Settings: IRTD_PORT (the program's end), IRTD_ADDRESSES (the stand-in's probes).
 set -euo pipefail
 root="$(cd "$(dirname "$0")/.." && pwd)"
@@ -26,4 +27,4 @@ for _ in $(seq 50); do [ -e "$port" ] && [ -e "$probe_end" ] && break; sleep 0.1
 mono "$root/stubs/ProbeStandIn/bin/Debug/net48/ProbeStandIn.exe" "$probe_end" $addresses &
 pids+=($!)
 
-MONO_IOMAP=all mono "$root/src/bin/Debug/net48/VelneDor.exe" "$@"
+FONTCONFIG_FILE="$root/stubs/fonts.conf" MONO_IOMAP=all mono "$root/src/bin/Debug/net48/VelneDor.exe" "$@"
