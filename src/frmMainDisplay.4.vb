@@ -474,7 +474,7 @@ SkipDisplayReset:
     ''' There is no check on the switch value, so every StateChanged event clears trends, statistics
     ''' and alarms.
     ''' </summary>
-    Private Sub swReset_StateChanged(ByVal sender As System.Object, ByVal e As NationalInstruments.UI.ActionEventArgs) Handles swReset.StateChanged
+    Private Sub swReset_StateChanged(ByVal sender As System.Object, ByVal e As NationalInstruments.UI.ActionEventArgs) Handles swReset.StateChanged, swResetLD.StateChanged
         Try
             ResetTrendsAndStats("ResetAll")
             ResetAllAlarmConditions()
@@ -501,20 +501,6 @@ SkipDisplayReset:
         Catch ex As Exception
             MessageBox.Show("The following error occurred in..." & vbCrLf & _
             "frmMainDisplay.vb, Procedure: sldSampleRate_AfterChangeValue" & vbCrLf & "Err message: " & ex.Message.ToString(), ex.GetType().ToString())
-        End Try
-    End Sub
-
-    ''' <summary>
-    ''' The reset switch on the Live Data page does what swReset does on the Trends page.
-    ''' </summary>
-    Private Sub swResetLD_StateChanged(ByVal sender As System.Object, ByVal e As NationalInstruments.UI.ActionEventArgs) Handles swResetLD.StateChanged
-        Try
-            ResetTrendsAndStats("ResetAll")
-            ResetAllAlarmConditions()
-
-        Catch ex As Exception
-            MessageBox.Show("The following error occurred in..." & vbCrLf & _
-            "frmMainDisplay.vb, Procedure: swResetLD_StateChanged" & vbCrLf & "Err message: " & ex.Message.ToString(), ex.GetType().ToString())
         End Try
     End Sub
 
