@@ -308,7 +308,8 @@ Public Class frmAutoDetectIrtd
                     Close_TempProbe_SerialPort()
                     ThisRsp = OpenConfig_TempProbe_SerialPort(BaudRate, 2000, MyIRTDStartingComPort)
                     ' A port that cannot be opened is logged, and the loop moves on to the next
-                    ' port.
+                    ' port; after the last port, to the next baud rate. The search gives up only
+                    ' when the last port fails at the slowest rate.
                     If ThisRsp = "ERR" And ComPortsList.Count > 1 And FoundPort <> ComPortsList.Count - 1 Then
                         Me.tbCOMPortsFailedAutoDetect.Text = Me.tbCOMPortsFailedAutoDetect.Text & MyIRTDStartingComPort & vbCrLf
                         Me.tsStatus.Text = "Alert! " & MyIRTDStartingComPort & " could not be configured during auto search "
@@ -316,7 +317,7 @@ Public Class frmAutoDetectIrtd
                         Me.tbCOMPortsFailedAutoDetect.Text = Me.tbCOMPortsFailedAutoDetect.Text & MyIRTDStartingComPort & vbCrLf
                         Me.tsStatus.Text = "Alert! " & MyIRTDStartingComPort & " could not be configured during auto search "
                         Close_TempProbe_SerialPort()
-                        Return "N/A"
+                        If BaudRateCounter = IRTDBaudRateSearchList.Length - 1 Then Return "N/A"
                     Else
                         ' Delay to give the serial port a chance to come up.
                         MyDelay(300)  ' # milliseconds

@@ -150,9 +150,9 @@ Partial Public Class frmMainDisplay
             Call Read_SelectedProbeParameter(gAsFoundAddress, "EF", strResp)
 
             ' If no error then update status
-            If strProbeResp <> "ERR" Then
-                ' Success is judged only from the parameter readback, not from the EF response.
-                ' The raw EF response in strResp goes to the LEDs as is.
+            If strProbeResp <> "ERR" And strResp <> "ERR" Then
+                ' Success needs both the parameter readback and the EF response. The raw EF
+                ' response in strResp goes to the LEDs as is.
                 tslStatus.Text = "IRTD parameter: " & Param & " updated and readback: OK"
                 Call UpdateStatusLeds(strResp)
             Else
@@ -160,7 +160,7 @@ Partial Public Class frmMainDisplay
                 ' This is the same failure value used for a failed write, so the LEDs show the
                 ' same state in both cases.
                 Call UpdateStatusLeds("-999.999")
-                MsgBox("Unable to read error flag (EF) parameter", , "Error occurred")
+                If strResp = "ERR" Then MsgBox("Unable to read error flag (EF) parameter", , "Error occurred")
             End If
 
             ' This is reached only when the write and readback path ran to the end.

@@ -32,14 +32,14 @@ Partial Public Class frmMainDisplay
 
                 Try
 
-                    Dim fs As FileStream
                     Dim br As BinaryReader
-                    fs = New FileStream(strFullFilePath, FileMode.Open, FileAccess.Read)
-                    br = New BinaryReader(fs)
-                    fs.Seek(0, SeekOrigin.Begin)
-                    Dim hashFileContent As String = br.ReadString
-                    br.Close()
-                    fs.Close()
+                    Dim hashFileContent As String
+                    Using fs As New FileStream(strFullFilePath, FileMode.Open, FileAccess.Read)
+                        br = New BinaryReader(fs)
+                        fs.Seek(0, SeekOrigin.Begin)
+                        hashFileContent = br.ReadString
+                        br.Close()
+                    End Using
 
                     Dim td_des As New clsSimple3Des("9999")
 

@@ -59,7 +59,7 @@ Partial Public Class frmMainDisplay
       ' Each tick chooses units, sets the timestamp, reads and plots each enabled probe, computes
       ' the delta, updates statistics and their reset, writes a log row, then checks limits. An
       ' exception not handled inside ends the tick in the message boxes at the end; that Catch
-      ' does not stop the timer.
+      ' stops the timer.
       Try
 
          '************************************************
@@ -717,7 +717,7 @@ Partial Public Class frmMainDisplay
                      ' while the reading stays out of range. When the sound condition passes, an
                      ' item must be selected in cbAlarmSound, or SelectedItem.ToString throws into
                      ' the outer Catch.
-                     If (Not cbAlarmSound.SelectedText = "None") Then EnabDisbAlarmSound("SoundStart", cbAlarmSound.SelectedItem.ToString) 'Play alarm sound
+                     If (Not cbAlarmSound.Text = "None") Then EnabDisbAlarmSound("SoundStart", cbAlarmSound.SelectedItem.ToString) 'Play alarm sound
                      gPrevSTDHiAlarm = True
                   gPrevSTDOkAlarm = False
 
@@ -749,7 +749,7 @@ Partial Public Class frmMainDisplay
                ' A low entry can follow a high one without passing through OK; the high flag then
                ' stays set.
                If (dblTempProbe1 <= Val(strSTDLoLimit) And gPrevSTDLoAlarm = False) Then
-                     If (Not cbAlarmSound.SelectedText = "None") Then EnabDisbAlarmSound("SoundStart", cbAlarmSound.SelectedItem.ToString) 'Play alarm sound
+                     If (Not cbAlarmSound.Text = "None") Then EnabDisbAlarmSound("SoundStart", cbAlarmSound.SelectedItem.ToString) 'Play alarm sound
 
                      gPrevSTDLoAlarm = True
                   gPrevSTDOkAlarm = False
@@ -813,7 +813,7 @@ Partial Public Class frmMainDisplay
                End If
 
                If (dblTempProbe2 >= Val(strUUTHiLimit) And gPrevUUTHiAlarm = False) Then
-                     If (Not cbAlarmSound.SelectedText = "None") Then EnabDisbAlarmSound("SoundStart", cbAlarmSound.SelectedItem.ToString) 'Play alarm sound
+                     If (Not cbAlarmSound.Text = "None") Then EnabDisbAlarmSound("SoundStart", cbAlarmSound.SelectedItem.ToString) 'Play alarm sound
 
                      gPrevUUTHiAlarm = True
                   gPrevUUTOkAlarm = False
@@ -843,7 +843,7 @@ Partial Public Class frmMainDisplay
 
                End If
                If (dblTempProbe2 <= Val(strUUTLoLimit) And gPrevUUTLoAlarm = False) Then
-                     If (Not cbAlarmSound.SelectedText = "None") Then EnabDisbAlarmSound("SoundStart", cbAlarmSound.SelectedItem.ToString) 'Play alarm sound
+                     If (Not cbAlarmSound.Text = "None") Then EnabDisbAlarmSound("SoundStart", cbAlarmSound.SelectedItem.ToString) 'Play alarm sound
 
                      gPrevUUTLoAlarm = True
                   gPrevUUTOkAlarm = False
@@ -906,7 +906,7 @@ Partial Public Class frmMainDisplay
                End If
 
                If (dblDeltaUUTSTD >= Val(strDELTAHiLimit) And gPrevDeltaHiAlarm = False) Then
-                     If (Not cbAlarmSound.SelectedText = "None") Then EnabDisbAlarmSound("SoundStart", cbAlarmSound.SelectedItem.ToString) 'Play alarm sound
+                     If (Not cbAlarmSound.Text = "None") Then EnabDisbAlarmSound("SoundStart", cbAlarmSound.SelectedItem.ToString) 'Play alarm sound
 
                      gPrevDeltaHiAlarm = True
                   gPrevDeltaOkAlarm = False
@@ -936,7 +936,7 @@ Partial Public Class frmMainDisplay
 
                End If
                If (dblDeltaUUTSTD <= Val(strDELTALoLimit) And gPrevDeltaLoAlarm = False) Then
-                     If (Not cbAlarmSound.SelectedText = "None") Then EnabDisbAlarmSound("SoundStart", cbAlarmSound.SelectedItem.ToString) 'Play alarm sound
+                     If (Not cbAlarmSound.Text = "None") Then EnabDisbAlarmSound("SoundStart", cbAlarmSound.SelectedItem.ToString) 'Play alarm sound
 
                      gPrevDeltaLoAlarm = True
                   gPrevDeltaOkAlarm = False
@@ -975,6 +975,9 @@ Partial Public Class frmMainDisplay
          End If
 
    Catch ex As Exception
+      ' The timer stops before the boxes, so an error that repeats on every tick shows them once.
+      ' Find Probes starts the readings again.
+      TimerProbes.Enabled = False
       MessageBox.Show(GetExceptionInfo(ex))
       MessageBox.Show("The following error occurred in..." & vbCrLf _
          & "frmMainDisplay.vb, Procedure: TimerProbes_Tick" & vbCrLf _

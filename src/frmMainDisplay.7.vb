@@ -632,11 +632,10 @@ Partial Public Class frmMainDisplay
             MyDelay(1500)
             pbReading.Value = 0
 
-            ' The warning is shown unless entry 26 (XT) was read during this call and its reply
-            ' contained "(DEC: 0)". bGripUsingDecXT starts False and only that entry can set it.
-            ' With MyTotParametersToRead at 25, or in the single-parameter mode with another code,
-            ' entry 26 is not read.
-            If Not bGripUsingDecXT Then
+            ' The warning is shown when entry 26 (XT) was read during this call and its reply
+            ' did not contain "(DEC: 0)". With MyTotParametersToRead at 25, or in the
+            ' single-parameter mode with another code, entry 26 is not read and no warning is shown.
+            If Not bGripUsingDecXT And MyGripXTDec <> "" Then
                 MsgBox("The system has detected that a transmission" & vbCrLf _
                      & "termination (XT) character: " & MyGripXTDec & " is being used." & vbCrLf _
                      & "Please set the (XT) parameter to: NONE" & vbCrLf _

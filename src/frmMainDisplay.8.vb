@@ -163,9 +163,9 @@ Finished:
                 Case "TS", "XT", "BR"
 
                 Case "FB"
-                    ' FB is padded to four digits: "FB=7" gives "0007" and "FB=123" gives "0123".
-                    ' An empty value makes CInt throw, and the Catch below reports it.
-                    CurParamStringValue = Trim(Mid(tbCurParamVal.Text, 4, Len(tbCurParamVal.Text) - 3))
+                    ' FB is padded to four digits: "FB=7" gives "0007" and "FB=123" or "FB=0123"
+                    ' gives "0123". An empty value makes CInt throw, and the Catch below reports it.
+                    CurParamStringValue = CInt(Trim(Mid(tbCurParamVal.Text, 4, Len(tbCurParamVal.Text) - 3))).ToString
                     Select Case Len(CurParamStringValue)
                         Case 4
                             LeadingZeros = ""
@@ -178,7 +178,7 @@ Finished:
                         Case 0
                             LeadingZeros = ""
                     End Select
-                    CurParamStringValue = LeadingZeros & CInt(CurParamStringValue).ToString
+                    CurParamStringValue = LeadingZeros & CurParamStringValue
                     tbSFB.Text = CurParamStringValue
 
                     '***********************************************************************************************************************

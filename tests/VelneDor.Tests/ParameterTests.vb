@@ -15,6 +15,11 @@ Public Class ParameterTests
             Assert.Equal("1234", frm.tbDP.Text)
             Assert.True(frm.ledOK.Value)
             Assert.Equal("All IRTD parameter values read and updated successfully!", frm.tslStatus.Text)
+            ' Below firmware 4 the terminator is not read, so there is no terminator warning.
+            Using answers As New DialogAnswerer()
+                Assert.True(frm.ReadAndDisplayCurrentProbeParameters("False", "01"))
+                Assert.Empty(answers.Messages)
+            End Using
 
             frm.Tag = "tbFA"
             frm.tbFARAAD.Text = "07"
@@ -109,7 +114,7 @@ Public Class ParameterTests
             frm.SetParameterToCurrentValue("FA")
             Assert.Equal("05", frm.tbFARAAD.Text)
             frm.Tag = "tbFB"
-            frm.tbCurParamVal.Text = "FB=123"
+            frm.tbCurParamVal.Text = "FB=0123"
             frm.SetParameterToCurrentValue("FB")
             Assert.Equal("0123", frm.tbSFB.Text)
         End Using

@@ -15,6 +15,19 @@ Public Class ProbeTests
             Assert.Equal("Port=" & ProbeLine.Port & ",Baud=9600,Address=02,S/N=M0116,FW4=T", frm.tbProbe2Found.Text)
             Assert.Equal("01", gProbe1DetectedAddr)
             Assert.Equal("02", gProbe2DetectedAddr)
+
+            ' With the stand-in's port out of the list and a last port that cannot be opened, the
+            ' other ports are still tried at every baud rate, and the failed port is listed each time.
+            File.Move(ProbeLine.Port, "/dev/irtd-test-hidden")
+            File.WriteAllText("/dev/ttyUSB_ZZ", "")
+            Try
+                frm.sldAddress.Value = 2
+                Assert.Equal(cNA, frm.FindIRTDCurrentComPortAddressAndBaudRate())
+                Assert.Equal(6, frm.tbCOMPortsFailedAutoDetect.Lines.Count(Function(l) l = "/dev/ttyUSB_ZZ"))
+            Finally
+                File.Delete("/dev/ttyUSB_ZZ")
+                File.Move("/dev/irtd-test-hidden", ProbeLine.Port)
+            End Try
         End Using
         Close_TempProbe_SerialPort()
     End Sub
@@ -41,6 +54,15 @@ Public Class ProbeTests
             Dim delta As Double = CDbl(frm.tbTempProbe2.Text) - CDbl(frm.tbTempProbe1.Text)
             Assert.Equal("(UUT - STD)     DELTA: " & Format(delta, "###0.000") & " °C", frm.lbDeltaLiveDataPage1.Text)
             Assert.Equal(1, frm.ScatterPlotDelta.HistoryCount)
+
+            ' An error that would repeat on every tick stops the timer, so its boxes come once.
+            frm.TimerProbes.Enabled = True
+            frm.tbPointsBoth.Text = "x"
+            Using answers As New DialogAnswerer()
+                FormCalls.RunHandler(frm, "TimerProbes_Tick")
+                Assert.Equal(2, answers.Messages.Count)
+            End Using
+            Assert.False(frm.TimerProbes.Enabled)
         End Using
         Close_TempProbe_SerialPort()
     End Sub
