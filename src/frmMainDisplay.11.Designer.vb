@@ -1,4 +1,0 @@
-Partial Class frmMainDisplay
-    Inherits System.Windows.Forms.Form
-
-End Class
