@@ -8,8 +8,6 @@ Imports Ivi.Visa
 Partial Public Class frmMainDisplay
     Inherits System.Windows.Forms.Form
 
-    Private a As Double
-
 
     ''' <summary>
     ''' Clears the alarm flags, limit-box colours, H1/L1 markers and LEDs for all three channels.

@@ -453,15 +453,13 @@ Partial Public Class frmMainDisplay
         Dim ProbeDbParam(29) As String 'String array used to store database parameter to read
         Dim ProbeTextBoxCtrl(29) As System.Windows.Forms.TextBox 'Textbox array used to contain UI text box control
         Dim RW, MyTotParametersToRead As Int32
-        Dim QueryParam, NewQueryParam As String
-        Dim MyReply, BaudRateMode, GripVersion As String
+        Dim QueryParam As String
         Dim ErrMsg As String = ""
         Dim MyHD As String = ""
         Dim MyXT As String = ""
         Dim myProbesFound As String = ""
-        Dim bRetVal, CancelOperation As Boolean
-        Dim CB_M_State, PageNb As Int32
-        Dim MyGripXTDec, CurrentXTChar As String
+        Dim PageNb As Int32
+        Dim MyGripXTDec As String
         Dim bGripUsingDecXT As Boolean = False
         MyGripXTDec = ""
 

@@ -41,8 +41,6 @@ Partial Public Class frmMainDisplay
       Dim OutStr As String = "" 'Used to format the y-axis data to four decimal places
       Dim uunit As String = "" 'Used to store the units ie: ohms, oC, oF, oK from combo box
       Dim tunit As String = "" 'Used to store the temp unit ie: oC, oF, oK from combo box
-      Dim rstrtime1 As DateTime
-      Dim rstrtime2 As DateTime
       Dim strSTDHiLimit As String 'Standard probe high alarm limit
       Dim strSTDLoLimit As String 'Standard probe low alarm limit
       Dim strUUTHiLimit As String 'UUT probe high alarm limit

@@ -5,8 +5,6 @@ Imports System.Math
 Partial Public Class frmMainDisplay
     Inherits System.Windows.Forms.Form
 
-    Private storedValue As Double
-
     ''' <summary>
     ''' Checks the form field that belongs to the named probe command. It shows a message for each
     ''' rule broken and returns False if any check fails.
