@@ -64,7 +64,7 @@ Partial Public Class frmMainDisplay
     ''' Runs on StateChanged, after a change has passed ValidateAlarmLimits. It handles only the
     ''' channel whose switch changed and then refreshes the shared ON/OFF labels.
     ''' </summary>
-    Private Sub EnabDisAlarmOjbs(ByVal sender As System.Object, ByVal e As NationalInstruments.UI.ActionEventArgs) Handles swDELTAAED.StateChanged, swUUTAED.StateChanged, swSTDAED.StateChanged
+    Private Sub EnabDisAlarmObjs(ByVal sender As System.Object, ByVal e As NationalInstruments.UI.ActionEventArgs) Handles swDELTAAED.StateChanged, swUUTAED.StateChanged, swSTDAED.StateChanged
 
         ' The Handles list contains only Switch controls, so sender is always a Switch here.
         Dim tSwitch As NationalInstruments.UI.WindowsForms.Switch = DirectCast(sender, NationalInstruments.UI.WindowsForms.Switch)

@@ -1,4 +1,4 @@
-Module modProgRevison
+Module modProgRevision
 
     ''' <summary>
     ''' Text for an about display. Every field ends with two line breaks, which leaves a blank line
