@@ -317,7 +317,7 @@ Public Class frmAutoDetectIrtd
                         Me.tbCOMPortsFailedAutoDetect.Text = Me.tbCOMPortsFailedAutoDetect.Text & MyIRTDStartingComPort & vbCrLf
                         Me.tsStatus.Text = "Alert! " & MyIRTDStartingComPort & " could not be configured during auto search "
                         Close_TempProbe_SerialPort()
-                        If BaudRateCounter = IRTDBaudRateSearchList.Length - 1 Then Return "N/A"
+                        If BaudRateCounter = IRTDBaudRateSearchList.Length - 1 Then Return cNA
                     Else
                         ' Delay to give the serial port a chance to come up.
                         MyDelay(300)  ' # milliseconds

@@ -35,7 +35,7 @@ Partial Public Class frmMainDisplay
             Call Read_CheckFirmwareRevision4OrHigher(gAsFoundAddress, gProbeAtVer4orHigher, gAsFoundBaudRate)
 
             ' The firmware could not be determined, so stop before any parameter is read.
-            If gProbeAtVer4orHigher = "N/A" Then
+            If gProbeAtVer4orHigher = cNA Then
                 MsgBox("Unable to read and/or determine" & vbCrLf & _
                 "current probe identity 'ID' (firmware) parameter." & vbCrLf & _
                 "Please check probe connection and/or probe" & vbCrLf & _

@@ -338,7 +338,7 @@ Partial Public Class frmMainDisplay
                 Me.tbSTDBusyScreen.Visible = True
                 Me.gbxProbe1.Enabled = True
                 Me.gbxStatProbe1.Enabled = True
-                Me.tbLogFile1.Text = "N/A"
+                Me.tbLogFile1.Text = cNA
                 Me.tbSNProbe1.Text = "S/N:"
                 Me.tbTempProbe1.Text = ""
                 Me.LedProbe1.Visible = True
@@ -380,7 +380,7 @@ Partial Public Class frmMainDisplay
                 Me.tbUUTBusyScreen.Visible = True
                 Me.gbxProbe2.Enabled = True
                 Me.gbxStatProbe2.Enabled = True
-                Me.tbLogFile1.Text = "N/A"
+                Me.tbLogFile1.Text = cNA
                 Me.tbSNProbe2.Text = "S/N:"
                 Me.tbTempProbe2.Text = ""
                 Me.LedProbe2.Visible = True

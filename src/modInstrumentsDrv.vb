@@ -490,7 +490,7 @@ Module modInstrumentsDrv
                 Close_TempProbe_SerialPort()
                 MsgBox("Error occurred while trying to configure serial port in" & vbCrLf & _
                        "modInstrumentsDrv.vb, Procedure: Read_CheckFirmwareRevision4OrHigher", , "Error configuring serial port")
-                PrbFirmwareReturned = "N/A"
+                PrbFirmwareReturned = cNA
                 Exit Sub
             End If
 
@@ -506,7 +506,7 @@ Module modInstrumentsDrv
 
         Catch ex As Exception
             gSerialSesTempProbe.Flush(Ivi.Visa.IOBuffers.ReadWrite, True)
-            PrbFirmwareReturned = "N/A"
+            PrbFirmwareReturned = cNA
             Exit Sub
         End Try
 
@@ -535,14 +535,14 @@ Module modInstrumentsDrv
                 ElseIf Val(Mid$(TempString2, CInt(CheckFWVPos + 1), 1)) < 4 Then
                     PrbFirmwareReturned = "False"
                 Else
-                    PrbFirmwareReturned = "N/A"
+                    PrbFirmwareReturned = cNA
                 End If
                 Exit Sub
             End If
 
         Catch ex As Exception
             gSerialSesTempProbe.Flush(Ivi.Visa.IOBuffers.ReadWrite, True)
-            PrbFirmwareReturned = "N/A"
+            PrbFirmwareReturned = cNA
             Exit Sub
         End Try
 
@@ -572,7 +572,7 @@ Module modInstrumentsDrv
 
         Catch ex As Exception
             gSerialSesTempProbe.Flush(Ivi.Visa.IOBuffers.ReadWrite, True)
-            PrbFirmwareReturned = "N/A"
+            PrbFirmwareReturned = cNA
             Exit Sub
         End Try
 
