@@ -185,7 +185,7 @@ Partial Public Class frmMainDisplay
             ' The case labels must match the designer names of the switches. A switch whose name
             ' matches no case selects nothing, yet the trends, statistics and alarms below are
             ' still reset.
-            Select Case CType(tempSwitch, Control).Name
+            Select Case tempSwitch.Name
                 Case "swDegC" 'Convert the probe readings to °Celsius.
                     ' Only a switch that reads False here becomes the active unit. One already on
                     ' jumps to SkipDisplayReset, so clicking the current unit keeps the trends,

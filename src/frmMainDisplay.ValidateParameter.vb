@@ -162,8 +162,8 @@ Partial Public Class frmMainDisplay
 
                         ' A 4-character entry that is not numeric makes CInt throw. The Catch
                         ' below then reports it and returns False.
-                        Dim iscan As Integer = CInt(tbSFB.Text)
-                        If iscan < 0 Or iscan > 9999 Then
+                        Dim FilterBand As Integer = CInt(tbSFB.Text)
+                        If FilterBand < 0 Or FilterBand > 9999 Then
                             MsgBox(MyParam & " value must be" & vbNewLine & "between 0000 and 9999", MsgBoxStyle.OkOnly, "Value out of range")
                             ValidateProbeParameter = False
                         End If
@@ -186,8 +186,8 @@ Partial Public Class frmMainDisplay
 
                         ' fa, ra and ad all read tbFARAAD as two digits. fa accepts 01 to 13,
                         ' while ra and ad accept 01 to 99.
-                        Dim mscan As Integer = CInt(tbFARAAD.Text)
-                        If mscan < 1 Or mscan > 13 Then
+                        Dim FilterAmount As Integer = CInt(tbFARAAD.Text)
+                        If FilterAmount < 1 Or FilterAmount > 13 Then
                             MsgBox(MyParam & " value must be" & vbNewLine & "between 01 and 13", MsgBoxStyle.OkOnly, "Value out of range")
                             ValidateProbeParameter = False
                         End If
@@ -207,8 +207,8 @@ Partial Public Class frmMainDisplay
 
                     If Len(tbFARAAD.Text) = 2 Then
 
-                        Dim nscan As Integer = CInt(tbFARAAD.Text)
-                        If nscan < 1 Or nscan > 99 Then
+                        Dim CyclesBeforeCalibration As Integer = CInt(tbFARAAD.Text)
+                        If CyclesBeforeCalibration < 1 Or CyclesBeforeCalibration > 99 Then
                             MsgBox(MyParam & " value must be" & vbNewLine & "between 01 and 99", MsgBoxStyle.OkOnly, "Value out of range")
                             ValidateProbeParameter = False
                         End If
@@ -228,8 +228,8 @@ Partial Public Class frmMainDisplay
 
                     If Len(tbFARAAD.Text) = 2 Then
 
-                        Dim pscan As Integer = CInt(tbFARAAD.Text)
-                        If pscan < 1 Or pscan > 99 Then
+                        Dim NewAddress As Integer = CInt(tbFARAAD.Text)
+                        If NewAddress < 1 Or NewAddress > 99 Then
                             MsgBox(MyParam & " value must be" & vbNewLine & "between 01 and 99", MsgBoxStyle.OkOnly, "Value out of range")
                             ValidateProbeParameter = False
                         End If
