@@ -19,7 +19,6 @@ Public Class frmAutoDetectIrtd
         Dim MyIRTDStartingComPort As String = ""
         Dim BaudRateCounter As Integer = 0
         Dim WaitTime As Single = 0.0   ' wait time for delay statement
-        Dim MyTestRsp As String = ""
         Dim BaudRate As Integer = 0
         Dim ProbeFoundCount As Integer = 0
         Dim StartComPortAndBaudRate As String
@@ -235,28 +234,19 @@ Public Class frmAutoDetectIrtd
         Dim BaudRateCounter As Integer = 0
         Dim WaitTime As Single = 0.0   ' wait time for delay statement
         Dim BaudRate As String = ""
-        Dim TimeOutTries As Integer = 0
-        Dim BeginRange As Integer = 0
-        Dim testAddress As String = ""
         Dim MyRsp As String = ""
-        Dim MyVersion As String = ""
         Dim ThisRsp As String = ""
-        Dim IRTD_PacketDelimiter As String = ""
         Dim TryAddr4 As String = ""
-        Dim EndRange As Integer = 0
         ' Baud rates are tried from fastest to slowest. The Loop Until BaudRateCounter > 5 below
         ' covers exactly these six entries, so the list and that limit must change together.
         Dim IRTDBaudRateSearchList() As String = {"9600", "4800", "2400", "1200", "0600", "0300"}
-        Dim DetectError As String = ""
         Dim SerialNumber As String = ""
-        Dim tryFoundPort As Integer = 0
         Dim ProbeFoundCount As Integer = 0
         Dim FirstIRTD_FoundComPort As String = ""
         Dim FirstIRTD_FoundAddress As String = ""
         Dim MyIRTDStartingComPort As String = ""
         Dim UseLastComPortUsed As Boolean = False
         Dim ComPortsList As New List(Of String)
-        Dim ForceComPort As String = ""
         Dim XferCode As Integer
         Dim FoundPort As Integer
 

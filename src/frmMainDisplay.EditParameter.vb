@@ -132,8 +132,6 @@ Finished:
     ''' leave the edit controls as initialised.
     ''' </summary>
     Public Sub SetParameterToCurrentValue(ByVal MyParam As String)
-        Dim CurParamString As String = ""
-
         Dim CurParamStringValue As String = ""
         Dim CurParamNumberText As String = ""
         Dim LeadingZeros As String = ""
@@ -141,9 +139,6 @@ Finished:
 
         Dim LowerCaseMyParam As String
         Dim LongParamName As String
-        Dim MyCommandString As String = ""
-
-        Dim SingleChar As String = ""
 
         Try
             LowerCaseMyParam = Strings.Right(Me.Tag, 2)

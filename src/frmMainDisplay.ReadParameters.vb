@@ -454,10 +454,6 @@ Partial Public Class frmMainDisplay
         Dim ProbeTextBoxCtrl(29) As System.Windows.Forms.TextBox 'Textbox array used to contain UI text box control
         Dim RW, MyTotParametersToRead As Int32
         Dim QueryParam As String
-        Dim ErrMsg As String = ""
-        Dim MyHD As String = ""
-        Dim MyXT As String = ""
-        Dim myProbesFound As String = ""
         Dim PageNb As Int32
         Dim MyGripXTDec As String
         Dim bGripUsingDecXT As Boolean = False

@@ -22,7 +22,6 @@ Partial Public Class frmMainDisplay
    Private Sub TimerProbes_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerProbes.Tick
       'This subroutine is the main code loop once the motion control is initialized and set up for a sweep test
       '****************************************************************************************************************
-      Dim TP As String = "" 'Temp Probe
       Dim TP1 As String = "" 'Temp Probe1
       Dim TP2 As String = "" 'Temp Probe2
       Dim outputStr1STD As String = ""
@@ -38,9 +37,7 @@ Partial Public Class frmMainDisplay
       Dim cCalDate2 As String = ""
       Dim formatstraxis As String = "" 'Used to format the y-axis data to four decimal places
       Dim formatstr As String = "" 'Used to format the y-axis data to four decimal places
-      Dim OutStr As String = "" 'Used to format the y-axis data to four decimal places
       Dim uunit As String = "" 'Used to store the units ie: ohms, oC, oF, oK from combo box
-      Dim tunit As String = "" 'Used to store the temp unit ie: oC, oF, oK from combo box
       Dim strSTDHiLimit As String 'Standard probe high alarm limit
       Dim strSTDLoLimit As String 'Standard probe low alarm limit
       Dim strUUTHiLimit As String 'UUT probe high alarm limit

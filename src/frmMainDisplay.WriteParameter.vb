@@ -20,7 +20,6 @@ Partial Public Class frmMainDisplay
 
         Dim strProbeResp As String = ""
         Dim strResp As String = ""
-        Dim strCmd As String = ""
         Dim strReadback As String = ""
         Dim strError As String = ""
 
