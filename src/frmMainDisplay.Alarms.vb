@@ -465,7 +465,7 @@ Partial Public Class frmMainDisplay
             If Len(tTextBox.Text) >= 9 Then
                 ' Backspace (8) is the only key passed through at the cap, so the entry can still
                 ' be shortened.
-                If Asc(e.KeyChar) = 8 Then 'keycode for backspace, so allow it to be processed
+                If Asc(e.KeyChar) = Keys.Back Then 'keycode for backspace, so allow it to be processed
                     Exit Sub
                 End If
                 ' Setting KeyChar to ChrW(0) stops the key from reaching the box.

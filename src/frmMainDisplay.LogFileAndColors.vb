@@ -15,7 +15,7 @@ Partial Public Class frmMainDisplay
                                          MsgBoxStyle.OkCancel, _
                                          "Please read note...")
 
-        If response = 2 Then Exit Sub 'clicked Cancel
+        If response = vbCancel Then Exit Sub 'clicked Cancel
 
         Dim ofd_file As New OpenFileDialog
 
@@ -169,7 +169,7 @@ Partial Public Class frmMainDisplay
                     ElseIf ColorDialog.Color = Color.Black Then
                         Dim response2 As Integer = MsgBox("The color selected is not a valid selection!" & vbCrLf & "Please select another color.", MsgBoxStyle.RetryCancel, "Invalid color selected!")
 
-                        If response2 = 4 Then
+                        If response2 = vbRetry Then
                             ' TRY AGAIN BUT IF ABORT THEN JUST QUIT
                             Continue While
                         Else
@@ -186,7 +186,7 @@ Partial Public Class frmMainDisplay
                                                   "new color as the default for STD probe items?", _
                                                   MsgBoxStyle.YesNo, "Save as default?")
 
-                If response3 = 6 Then
+                If response3 = vbYes Then
                     ' YES TO SAVE AS DEFAULT
                     ' Save to user settings as new default
                     My.Settings.STDColor = ColorDialog.Color
@@ -289,7 +289,7 @@ Partial Public Class frmMainDisplay
                     ElseIf ColorDialog.Color = Color.Black Then
                         Dim response2 As Integer = MsgBox("The color selected is not a valid selection!" & vbCrLf & "Please select another color.", MsgBoxStyle.RetryCancel, "Invalid color selected!")
 
-                        If response2 = 4 Then
+                        If response2 = vbRetry Then
                             ' TRY AGAIN BUT IF ABORT THEN JUST QUIT
                             Continue While
                         Else
@@ -306,7 +306,7 @@ Partial Public Class frmMainDisplay
                                                   "new color as the default for UUT probe items?", _
                                                   MsgBoxStyle.YesNo, "Save as default?")
 
-                If response3 = 6 Then
+                If response3 = vbYes Then
                     ' YES TO SAVE AS DEFAULT
                     ' Save to user settings as new default
                     My.Settings.UUTColor = ColorDialog.Color

@@ -603,7 +603,7 @@ Partial Public Class frmMainDisplay
     Private Sub FilterEditParameterKeys(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles tbFARAAD.KeyPress, tbSFB.KeyPress, tbCLLBUL.KeyPress, tbPasswordKY.KeyPress
         Dim Allowed As Boolean
         Try
-            If AscW(e.KeyChar) = 8 Then Exit Sub
+            If AscW(e.KeyChar) = Keys.Back Then Exit Sub
             Select Case DirectCast(sender, TextBox).Name
                 Case "tbFARAAD", "tbSFB"
                     Allowed = Char.IsDigit(e.KeyChar)
