@@ -15,12 +15,6 @@ Public Class frmAutoDetectIrtd
         '
         ' #########################################################################################
         Dim ThisRsp As String = ""
-        Dim XferCode As Integer = 0
-        Dim MyIRTDStartingComPort As String = ""
-        Dim BaudRateCounter As Integer = 0
-        Dim WaitTime As Single = 0.0   ' wait time for delay statement
-        Dim BaudRate As Integer = 0
-        Dim ProbeFoundCount As Integer = 0
         Dim StartComPortAndBaudRate As String
 
         Try
@@ -232,9 +226,7 @@ Public Class frmAutoDetectIrtd
         Dim AddressValue As Integer = 0
         Dim CurrentAddress As String = ""
         Dim BaudRateCounter As Integer = 0
-        Dim WaitTime As Single = 0.0   ' wait time for delay statement
         Dim BaudRate As String = ""
-        Dim MyRsp As String = ""
         Dim ThisRsp As String = ""
         Dim TryAddr4 As String = ""
         ' Baud rates are tried from fastest to slowest. The Loop Until BaudRateCounter > 5 below
