@@ -9,7 +9,7 @@ Partial Public Class frmMainDisplay
     Inherits System.Windows.Forms.Form
 
     Private prevVal As Double
-    Private bIncDec As Boolean
+    Private bIncDecArmed As Boolean
 
 
     ''' <summary>
@@ -29,8 +29,8 @@ Partial Public Class frmMainDisplay
             curVal = knbIncDec.Value
             ' The first change after load only arms tracking with prevVal at 0. No limit is moved
             ' on that event.
-            If bIncDec = False Then
-                bIncDec = True
+            If bIncDecArmed = False Then
+                bIncDecArmed = True
                 prevVal = 0
             ElseIf prevVal = knbIncDec.Range.Maximum And curVal = knbIncDec.Range.Minimum Then
                 ' (adjFactor - (adjFactor - adjFactor)) equals adjFactor. Val gives 0 for empty
