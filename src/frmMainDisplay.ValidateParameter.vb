@@ -315,13 +315,11 @@ Partial Public Class frmMainDisplay
                     sCMD = lcCMD & tbDP.Text & tbCLLBUL.Text
 
                 Case "xt"
-                    Dim xxx As String
                     Dim s() As String
-                    xxx = cbXT.Text
                     ' Only the text before the first "|" in the selected item is sent, trimmed.
                     ' For example, "3 | Slow" sends "3". Split always returns at least one
                     ' element, so s(0) exists even when there is no "|".
-                    s = xxx.Split(New Char() {"|"c})
+                    s = cbXT.Text.Split(New Char() {"|"c})
                     sCMD = lcCMD & tbDP.Text & Trim(s(0))
 
                 Case "ky"
