@@ -20,7 +20,7 @@ Partial Public Class frmMainDisplay
 
    '****************************************************************************************************************
    Private Sub TimerProbes_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerProbes.Tick
-      'This subroutine is the main code loop once the motion control is initialized and set up for a sweep test
+      'This subroutine is the main code loop once the probes are found and their roles chosen
       '****************************************************************************************************************
       Dim TP1 As String = "" 'Temp Probe1
       Dim TP2 As String = "" 'Temp Probe2
