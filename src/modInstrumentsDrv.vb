@@ -104,7 +104,7 @@ Module modInstrumentsDrv
         Application.DoEvents()
 
         Try
-            ReadResults = gSerialSesTempProbe.RawIO.ReadString(CLng(16))
+            ReadResults = gSerialSesTempProbe.RawIO.ReadString(16)
             ' After this flush the first character is checked. Only a first character from the
             ' listed set is kept; any other is dropped. An empty reply passes, since InStr finds
             ' an empty string at position 1.
@@ -186,7 +186,7 @@ Module modInstrumentsDrv
         Application.DoEvents()
 
         Try
-            ReadResults = gSerialSesTempProbe.RawIO.ReadString(CLng(16))
+            ReadResults = gSerialSesTempProbe.RawIO.ReadString(16)
             gSerialSesTempProbe.Flush(Ivi.Visa.IOBuffers.ReadWrite, True)
 
             'strip out initial carriage returns at times frobbing data: 
